@@ -158,7 +158,7 @@ Public Class fentaFen
 
             rpt = New XtraNorneno
 
-            If Not FromStoreName4 = "" Then
+            If Not FromStoreName3 = "" Then
                 rpt.cellFromStore.Text = FromStoreName3 & vbCrLf
             End If
 
