@@ -1,5 +1,6 @@
 -- Transfer out TO 125 of 2026-12-01, valid, from store 101 to store 102, with two lines; the setup
--- row and store 101's footer message. The tests change it as each case needs.
+-- row and store 101's footer message; the lines stand out of serial order. The tests change it as
+-- each case needs.
 DELETE FROM TransferOutDetail;
 DELETE FROM TransferOutHeader;
 DELETE FROM StoreOption;
@@ -17,5 +18,5 @@ INSERT INTO StoreOption VALUES (0, 0, 'TOutFooterMsg', 101, 'Thank you');
 INSERT INTO TransferOutHeader VALUES (101, 'TO', 125, '2026-12-01', 102, 0, 'Handle with care');
 
 INSERT INTO TransferOutDetail VALUES
-    (101, 'TO', 125, 1, 'Cotton Kurta', 'KU-114', '8901234567890', 'A1140', 'Indigo', 'M', 4, 899.00),
-    (101, 'TO', 125, 2, 'Linen Shirt', 'SH-220', '8901234567906', 'A2201', 'White', 'L', 2, 1299.50);
+    (101, 'TO', 125, 2, 'Linen Shirt', 'SH-220', '8901234567906', 'A2201', 'White', 'L', 2, 1299.50),
+    (101, 'TO', 125, 1, 'Cotton Kurta', 'KU-114', '8901234567890', 'A1140', 'Indigo', 'M', 4, 899.00);

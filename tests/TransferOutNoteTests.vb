@@ -16,6 +16,10 @@ Public Class TransferOutNoteTests
     Private Shared ReadOnly WebRoot As String = AppDomain.CurrentDomain.BaseDirectory
     Private Shared ReadOnly TermsFile As String = Path.Combine(WebRoot, "shopaid/transferoutpages/transferouts/Terms.rtf")
 
+    ''' <summary>
+    ''' Sets up a web request rooted at the test folder, as the host does. Mono reads the connection string
+    ''' from the root's web.config only for an application marked as hosted, as its web server marks it.
+    ''' </summary>
     Public Sub New()
         AppDomain.CurrentDomain.SetData(".appVPath", "/")
         AppDomain.CurrentDomain.SetData(".appPath", WebRoot)
@@ -142,10 +146,13 @@ Public Class TransferOutNoteTests
     End Sub
 
     <Fact>
-    Public Sub LeavesTheRemarksEmptyWhenThereAreNone()
-        Execute("UPDATE TransferOutHeader SET Remarks = $1", "")
+    Public Sub LeavesOutRemarksFooterAndSetupInformationThatAreNotThere()
+        Execute("UPDATE TransferOutHeader SET Remarks = NULL; DELETE FROM StoreOption; UPDATE Setup SET Information = NULL")
+        Dim rpt As XtraReport = Print()
 
-        Assert.Equal("", Find(Print(), "lblRemarks").Text)
+        Assert.Equal("", Find(rpt, "lblRemarks").Text)
+        Assert.Equal("", Find(rpt, "lblGreetings").Text)
+        Assert.Equal("ProductDetail.EANCode", BoundMembers(Find(rpt, "cellEAN"))(0))
     End Sub
 
     <Fact>
