@@ -31,7 +31,7 @@ Public Class TransferOutNoteTests
     End Sub
 
     Private Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using Connection As New NpgsqlConnection(Helper.GetConnection().ConnectionString)
+        Using Connection As NpgsqlConnection = CType(Helper.GetConnection(), NpgsqlConnection)
             Connection.Open()
             Using Cmd As New NpgsqlCommand(sql, Connection)
                 For Each Value As Object In values
