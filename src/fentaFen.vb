@@ -287,7 +287,6 @@ Public Class fentaFen
                 rpt.cellEAN.DataBindings.Add("Text", ds, "ProductDetail.EANCode")
             End If
 
-            rpt.cellEAN.DataBindings.Add("Text", ds, "ProductDetail.EANCode")
             rpt.CellArticle.DataBindings.Add("Text", ds, "ProductDetail.Article")
             rpt.cellColor.DataBindings.Add("Text", ds, "ProductDetail.Color")
             rpt.cellSize.DataBindings.Add("Text", ds, "ProductDetail.Size")
@@ -317,8 +316,6 @@ Public Class fentaFen
 
             rpt.cellTotalQty.DataBindings.Add("Text", ds, "ProductDetail.Quantity")
 
-            rpt.cellMRP.DataBindings.Add("Text", ds, "ProductDetail.MRP")
-
             rpt.lblCusName.Text = ToStoreName
             ' Address lines are joined with single spaces and only the ends are trimmed. An
             ' empty middle line leaves a double space, as in "A  C".
@@ -326,7 +323,7 @@ Public Class fentaFen
             rpt.lblTrNo.Text = "Transfer Memo No   : " & Print_TransactionNumber
             rpt.lblTrDate.Text = "Date :" & nodeTO.Attributes.GetNamedItem("TransferOutDate").Value
             rpt.lblStore.Text = ToStoreName11
-            rpt.lblStrAddress.Text = Trim(ToAddress11 & ToAddress21 & ToAddress31)
+            rpt.lblStrAddress.Text = Trim(ToAddress11 & " " & ToAddress21 & " " & ToAddress31)
 
             If Not ToTin1 = "" Then
                 rpt.lblDLNo.Text = Trim("TIN Number : " & ToTin1)

@@ -98,7 +98,8 @@ Public Class TransferOutNoteTests
         Assert.Equal({"1", "Cotton Kurta", "KU-114", "8901234567890", "A1140", "Indigo", "M", "4", "899.00", "3596.00"}, Detail.Rows(0).ItemArray)
         Assert.Equal("2599.00", Detail.Rows(1)("GrossAmount"))
         Assert.True(IsDBNull(Detail.Rows(4)("SNo")))
-        Assert.Equal("ProductDetail.EANCode", BoundMembers(Find(rpt, "cellEAN"))(0))
+        Assert.Equal({"ProductDetail.EANCode"}, BoundMembers(Find(rpt, "cellEAN")))
+        Assert.Equal({"ProductDetail.MRP"}, BoundMembers(Find(rpt, "cellMRP")))
         Assert.Equal({"ProductDetail.GrossAmount"}, BoundMembers(Find(rpt, "cellAmount")))
         Assert.Equal("6,195.00", Find(rpt, "cellTotalAmount").Text)
         Assert.Equal("2", rpt.Parameters("Precision").Value)
@@ -108,7 +109,7 @@ Public Class TransferOutNoteTests
         Assert.Equal("Transfer Memo No   : 125", Find(rpt, "lblTrNo").Text)
         Assert.Equal("Date :01/12/2026", Find(rpt, "lblTrDate").Text)
         Assert.Equal("Lake View", Find(rpt, "lblStore").Text)
-        Assert.Equal("4 Lake View StreetArera HillsBhopal 462001", Find(rpt, "lblStrAddress").Text)
+        Assert.Equal("4 Lake View Street Arera Hills Bhopal 462001", Find(rpt, "lblStrAddress").Text)
         Assert.Equal("TIN Number : TIN-102", Find(rpt, "lblDLNo").Text)
         Assert.Equal("Goods received in good condition", Find(rpt, "lblStatus").Text)
         Assert.Equal("Signature & Seal", Find(rpt, "lblSign").Text)
@@ -134,7 +135,7 @@ Public Class TransferOutNoteTests
     Public Sub BindsTheEANCellToStyleForLorvivexInAnyCase()
         Execute("UPDATE Setup SET Information = $1", "Made for LorViVex stores")
 
-        Assert.Equal("ProductDetail.Style", BoundMembers(Find(Print(), "cellEAN"))(0))
+        Assert.Equal({"ProductDetail.Style"}, BoundMembers(Find(Print(), "cellEAN")))
     End Sub
 
     <Fact>
