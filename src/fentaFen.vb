@@ -40,8 +40,8 @@ Public Class fentaFen
         Dim PM As String
         Dim Msg As String
         Dim Precision As String
-        Dim FrmStoreName, ToStoreName As String
-        Dim Company2 As String = ""
+        Dim FrmStoreName As String
+        Dim ClientName As String = ""
         Dim Row As DataRow
         Dim ProductDetailCount As Integer
         Dim Connection As IDbConnection
@@ -52,9 +52,9 @@ Public Class fentaFen
         Dim DetailXml As String
         Dim strResult As String
         Dim xmlResult As XmlDocument
-        Dim FrmTIN, FrmCST, FrmDL, FromStoreName3, FromStoreName4 As String
+        Dim FrmTin, FrmCST, FrmDL, ToBrandName, FrmBrandName As String
         Dim nodeStore As XmlNode
-        Dim FrmAddress11, FrmAddress21, FrmAddress31, FrmPhone1, ToAddress11, ToAddress21, ToAddress31, ToStoreName11, ToTin1, ToCST1, ToDL1, ToPhone1, FromStoreName21 As String
+        Dim FrmAddress1, FrmAddress2, FrmAddress3, FrmPhone, ToAddress1, ToAddress2, ToAddress3, ToStoreName, ToTin, ToCST, ToDL, ToPhone As String
         Dim nodeTO As XmlNode
         Dim reader As StringReader
         Dim ds As DataSet
@@ -113,17 +113,16 @@ Public Class fentaFen
             'Set the Node to the Particular Info For which we had fired the Query
             nodeStore = xmlResult.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
-            FrmAddress11 = nodeStore.Attributes.GetNamedItem("Address1").Value
-            FrmAddress21 = nodeStore.Attributes.GetNamedItem("Address2").Value
-            FrmAddress31 = nodeStore.Attributes.GetNamedItem("Address3").Value
-            FrmPhone1 = nodeStore.Attributes.GetNamedItem("LandLine").Value
-            Company2 = Setup.GetClientName(Connection)
+            FrmAddress1 = nodeStore.Attributes.GetNamedItem("Address1").Value
+            FrmAddress2 = nodeStore.Attributes.GetNamedItem("Address2").Value
+            FrmAddress3 = nodeStore.Attributes.GetNamedItem("Address3").Value
+            FrmPhone = nodeStore.Attributes.GetNamedItem("LandLine").Value
+            ClientName = Setup.GetClientName(Connection)
             FrmStoreName = nodeStore.Attributes.GetNamedItem("StoreName").Value
-            ToStoreName = nodeStore.Attributes.GetNamedItem("StoreName").Value
             FrmTin = nodeStore.Attributes.GetNamedItem("TINNumber").Value
             FrmCST = nodeStore.Attributes.GetNamedItem("CSTNumber").Value
             FrmDL = nodeStore.Attributes.GetNamedItem("DLNumber").Value
-            FromStoreName4 = nodeStore.Attributes.GetNamedItem("StoreBrandName").Value
+            FrmBrandName = nodeStore.Attributes.GetNamedItem("StoreBrandName").Value
 
             ' The second lookup replaces xmlResult and nodeStore, so all values for the first
             ' store must be read before this call.
@@ -138,16 +137,15 @@ Public Class fentaFen
             'Set the Node to the Particular Info For which we had fired the Query
             nodeStore = xmlResult.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
-            ToAddress11 = nodeStore.Attributes.GetNamedItem("Address1").Value
-            ToAddress21 = nodeStore.Attributes.GetNamedItem("Address2").Value
-            ToAddress31 = nodeStore.Attributes.GetNamedItem("Address3").Value
-            ToStoreName11 = nodeStore.Attributes.GetNamedItem("StoreName").Value
-            ToTin1 = nodeStore.Attributes.GetNamedItem("TINNumber").Value
-            ToCST1 = nodeStore.Attributes.GetNamedItem("CSTNumber").Value
-            ToDL1 = nodeStore.Attributes.GetNamedItem("DLNumber").Value
-            ToPhone1 = nodeStore.Attributes.GetNamedItem("LandLine").Value
-            FromStoreName21 = nodeStore.Attributes.GetNamedItem("StoreName").Value
-            FromStoreName3 = nodeStore.Attributes.GetNamedItem("StoreBrandName").Value
+            ToAddress1 = nodeStore.Attributes.GetNamedItem("Address1").Value
+            ToAddress2 = nodeStore.Attributes.GetNamedItem("Address2").Value
+            ToAddress3 = nodeStore.Attributes.GetNamedItem("Address3").Value
+            ToStoreName = nodeStore.Attributes.GetNamedItem("StoreName").Value
+            ToTin = nodeStore.Attributes.GetNamedItem("TINNumber").Value
+            ToCST = nodeStore.Attributes.GetNamedItem("CSTNumber").Value
+            ToDL = nodeStore.Attributes.GetNamedItem("DLNumber").Value
+            ToPhone = nodeStore.Attributes.GetNamedItem("LandLine").Value
+            ToBrandName = nodeStore.Attributes.GetNamedItem("StoreBrandName").Value
 
             ' The header must hold this node with TransactionValidity, TransferOutDate and
             ' Remarks attributes; otherwise the reads below throw NullReferenceException.
@@ -158,69 +156,69 @@ Public Class fentaFen
 
             rpt = New XtraNorneno
 
-            If Not FromStoreName3 = "" Then
-                rpt.cellFromStore.Text = FromStoreName3 & vbCrLf
+            If Not ToBrandName = "" Then
+                rpt.cellFromStore.Text = ToBrandName & vbCrLf
             End If
 
-            If Not FromStoreName21 = "" Then
-                rpt.cellFromStore.Text &= FromStoreName21
+            If Not ToStoreName = "" Then
+                rpt.cellFromStore.Text &= ToStoreName
             End If
 
             ' The first address line overwrites the cell and later lines append. If Address1
             ' is empty, the other lines are added after the cell's designed text.
-            If Not ToAddress11 = "" Then
+            If Not ToAddress1 = "" Then
 
-                rpt.cellFromAddress.Text = ToAddress11 & vbCrLf
+                rpt.cellFromAddress.Text = ToAddress1 & vbCrLf
             End If
 
-            If Not ToAddress21 = "" Then
-                rpt.cellFromAddress.Text &= ToAddress21 & vbCrLf
+            If Not ToAddress2 = "" Then
+                rpt.cellFromAddress.Text &= ToAddress2 & vbCrLf
             End If
 
-            If Not ToAddress31 = "" Then
-                rpt.cellFromAddress.Text &= ToAddress31
+            If Not ToAddress3 = "" Then
+                rpt.cellFromAddress.Text &= ToAddress3
             End If
 
-            If Not ToPhone1 = "" Then
+            If Not ToPhone = "" Then
                 ' Every present line except the last ends in vbCrLf, so a full block has no
                 ' trailing blank line.
-                rpt.cellFromPhone.Text = Trim("Phone : " & ToPhone1) & vbCrLf
+                rpt.cellFromPhone.Text = Trim("Phone : " & ToPhone) & vbCrLf
             End If
-            If Not ToTin1 = "" Then
-                rpt.cellFromPhone.Text &= Trim("TIN Number : " & ToTin1) & vbCrLf
+            If Not ToTin = "" Then
+                rpt.cellFromPhone.Text &= Trim("TIN Number : " & ToTin) & vbCrLf
             End If
-            If Not ToCST1 = "" Then
-                rpt.cellFromPhone.Text &= Trim("CST Number : " & ToCST1) & vbCrLf
+            If Not ToCST = "" Then
+                rpt.cellFromPhone.Text &= Trim("CST Number : " & ToCST) & vbCrLf
             End If
-            If Not ToDL1 = "" Then
-                rpt.cellFromPhone.Text &= Trim("DL Number  : " & ToDL1)
+            If Not ToDL = "" Then
+                rpt.cellFromPhone.Text &= Trim("DL Number  : " & ToDL)
             End If
 
-            If Not FromStoreName4 = "" Then
-                rpt.cellToStoreName.Text = FromStoreName4 & vbCrLf
+            If Not FrmBrandName = "" Then
+                rpt.cellToStoreName.Text = FrmBrandName & vbCrLf
             End If
 
             If Not FrmStoreName = "" Then
                 rpt.cellToStoreName.Text &= FrmStoreName
             End If
 
-            If Not FrmAddress11 = "" Then
+            If Not FrmAddress1 = "" Then
 
-                rpt.cellToAddress1.Text = FrmAddress11 & vbCrLf
+                rpt.cellToAddress1.Text = FrmAddress1 & vbCrLf
             End If
 
-            If Not FrmAddress21 = "" Then
-                rpt.cellToAddress1.Text &= FrmAddress21 & vbCrLf
+            If Not FrmAddress2 = "" Then
+                rpt.cellToAddress1.Text &= FrmAddress2 & vbCrLf
             End If
 
-            If Not FrmAddress31 = "" Then
-                rpt.cellToAddress1.Text &= FrmAddress31
+            If Not FrmAddress3 = "" Then
+                rpt.cellToAddress1.Text &= FrmAddress3
             End If
 
             ' Same layout rules as the other store block: each detail line is added only when
             ' non-empty, and only the last one has no trailing line break.
-            If Not FrmPhone1 = "" Then
-                rpt.cellToPhone.Text = Trim("Phone : " & FrmPhone1) & vbCrLf
+            If Not FrmPhone = "" Then
+                rpt.cellToPhone.Text = Trim("Phone : " & FrmPhone) & vbCrLf
             End If
             If Not FrmTin = "" Then
                 rpt.cellToPhone.Text &= Trim("TIN Number : " & FrmTin) & vbCrLf
@@ -249,9 +247,9 @@ Public Class fentaFen
 
             rpt.lblTOSeries.Text = ": " & Print_TransactionSeries
 
-            rpt.lblFrmStore.Text = ": " & ToStoreName
+            rpt.lblFrmStore.Text = ": " & FrmStoreName
 
-            rpt.lblToStore.Text = ": " & ToStoreName11
+            rpt.lblToStore.Text = ": " & ToStoreName
 
             ds = New DataSet("ProductDetail")
 
@@ -310,23 +308,23 @@ Public Class fentaFen
 
             Next
 
-            rpt.cellTotalAmount.Text = Format((TotalAmt), "##,##0.00")
+            rpt.cellTotalAmount.Text = Format(TotalAmt, "##,##0.00")
 
             DoWeHavePrintQtyLines = Helper.GetOptionValue(1, 20, Convert.ToInt32(FromStoreID), Connection, Nothing)
 
             rpt.cellTotalQty.DataBindings.Add("Text", ds, "ProductDetail.Quantity")
 
-            rpt.lblCusName.Text = ToStoreName
+            rpt.lblCusName.Text = FrmStoreName
             ' Address lines are joined with single spaces and only the ends are trimmed. An
             ' empty middle line leaves a double space, as in "A  C".
-            rpt.lblCusAddress.Text = Trim(FrmAddress11 & " " & FrmAddress21 & " " & FrmAddress31)
+            rpt.lblCusAddress.Text = Trim(FrmAddress1 & " " & FrmAddress2 & " " & FrmAddress3)
             rpt.lblTrNo.Text = "Transfer Memo No   : " & Print_TransactionNumber
             rpt.lblTrDate.Text = "Date :" & nodeTO.Attributes.GetNamedItem("TransferOutDate").Value
-            rpt.lblStore.Text = ToStoreName11
-            rpt.lblStrAddress.Text = Trim(ToAddress11 & " " & ToAddress21 & " " & ToAddress31)
+            rpt.lblStore.Text = ToStoreName
+            rpt.lblStrAddress.Text = Trim(ToAddress1 & " " & ToAddress2 & " " & ToAddress3)
 
-            If Not ToTin1 = "" Then
-                rpt.lblDLNo.Text = Trim("TIN Number : " & ToTin1)
+            If Not ToTin = "" Then
+                rpt.lblDLNo.Text = Trim("TIN Number : " & ToTin)
             End If
 
             rpt.lblStatus.Text = "Goods received in good condition"
